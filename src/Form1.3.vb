@@ -12,6 +12,9 @@ Partial Public Class Form1
 
     Public SSparaX As Double
     Public TL As Double
+    Public TD As Double
+    Public T_Z As Double
+    Public T_Y As Double
     Public TSpara As Double
     Public TUhelSpary As Double
     Public TUhelTrubkyZ As Double

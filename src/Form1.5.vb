@@ -6,12 +6,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This must be set before any button is used, since every handler reads the active document
-    ''' through it.
-    ''' </summary>
-    Public Shared Property ThisApplication As Inventor.Application
-
-    ''' <summary>
     ''' Builds two parts from TemplateFile and STemplateFile with the same parameter values and
     ''' saves them into a folder named after the open assembly. It then groups them in a new
     ''' sub-assembly and places that into the open assembly. This handler writes MD1, MD2, SD and

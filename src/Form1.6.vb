@@ -4,12 +4,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This is shared by all instances of the form. It must be set before any button is pressed,
-    ''' since every handler reads ActiveDocument from it.
-    ''' </summary>
-    Public Shared WithEvents ThisApplication As Inventor.Application
-
-    ''' <summary>
     ''' Builds a segmented elbow. One part per segment comes from TemplateFile, and each part is
     ''' saved, placed and tied to the one before it. Then the new assembly is saved and inserted
     ''' into the assembly that was active at the start.

@@ -623,7 +623,7 @@ Partial Public Class Form1
         'Load GeneralTemplate
         Try
             ' Both branches keep a hidden part document in oGeneralTemplate.
-            oGeneralTemplate = ThisApplication.Documents.Open(InventorPath & "GeneralTemplate.ipt", False)
+            oGeneralTemplate = ThisApplication.Documents.Open(InventorPath & "\GeneralTemplate.ipt", False)
         Catch e1 As Exception
             oGeneralTemplate = ThisApplication.Documents.Add(DocumentTypeEnum.kPartDocumentObject, ThisApplication.FileManager.GetTemplateFile(DocumentTypeEnum.kPartDocumentObject), False)
         End Try

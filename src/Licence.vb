@@ -21,8 +21,8 @@ Public Class Licence
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim T As TrialMode
-        T = New TrialMode
+        Dim T As TrialMode2
+        T = New TrialMode2
         T.Show()
         Me.Close()
     End Sub
