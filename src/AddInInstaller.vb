@@ -73,7 +73,7 @@ Public Class AddInInstaller
         End With
 
         ' When regasm is not found, nothing runs and the install goes on after the message.
-        If Not soubor.FileName Is Nothing Then
+        If soubor.FileName <> "" Then
             regasmProcess.StartInfo = soubor
 
             regasmProcess.Start()
