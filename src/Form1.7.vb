@@ -126,7 +126,13 @@ Partial Public Class Form1
         If CheckBox2.Checked = True Then Close()
     End Sub
 
+    Private ResetTab As System.Windows.Forms.TabPage
+
     Private Sub ResetParams()
+        ' Mono raises a tab page's Enter on every focus change inside it, not only when the tab is
+        ' entered, so the values are reset only when another tab was entered since the last reset.
+        If TabControl1.SelectedTab Is ResetTab Then Exit Sub
+        ResetTab = TabControl1.SelectedTab
         MD1 = 0
         MD2 = 0
         ML = 0
