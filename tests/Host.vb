@@ -61,8 +61,11 @@ Friend Class Answers
     Private WithEvents mTimer As New Timer With {.Interval = 100}
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Windows As New List(Of String)
+    ''' <summary>The file names the save dialogs proposed.</summary>
+    Public Shared ReadOnly Proposed As New List(Of String)
 
     Public Sub New(ByVal ParamArray Handlers() As Action(Of Form))
+        Proposed.Clear()
         For Each oHandler As Action(Of Form) In Handlers
             mQueue.Enqueue(oHandler)
         Next
@@ -85,9 +88,13 @@ Friend Class Answers
     ''' <summary>Answers the save dialog with that file in the given folder.</summary>
     Public Shared Function SaveAs(ByVal strFile As String) As Action(Of Form)
         Return Sub(oForm As Form)
-                   Dim oDialog As FileDialog = Nothing
                    For Each oControl As Control In oForm.Controls
-                       If TypeOf oControl Is ComboBox AndAlso oControl.Visible AndAlso oDialog Is Nothing Then oControl.Text = strFile
+                       ' The file name box is the one plain, editable combo box of the dialog.
+                       If oControl.GetType() Is GetType(ComboBox) AndAlso CType(oControl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
+                           Proposed.Add(oControl.Text)
+                           oControl.Text = strFile
+                           Exit For
+                       End If
                    Next
                    oForm.AcceptButton.PerformClick()
                End Sub
@@ -100,6 +107,8 @@ Friend Class Answers
         For Each oForm As Form In Application.OpenForms
             If mSeen.Contains(oForm) OrElse Not oForm.Visible Then Continue For
             mSeen.Add(oForm)
+            ' A dialog may come up again in the same window (the save dialog does), so a hidden one counts as new.
+            AddHandler oForm.VisibleChanged, Sub(s, a) If Not oForm.Visible Then mSeen.Remove(oForm)
             If oForm.GetType().Name = "MessageBoxForm" Then Messages.Add(CStr(Host.Field(oForm, "msgbox_text")))
             Windows.Add(oForm.GetType().Name)
             If mQueue.Count > 0 Then mQueue.Dequeue()(oForm)

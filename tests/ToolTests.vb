@@ -171,4 +171,166 @@ Public Class ToolTests
         oAbout.Close()
     End Sub
 
+    ''' <summary>The answers to a build: a message is confirmed, a file name answers a save dialog.</summary>
+    Private Function Build(ByVal ParamArray Steps() As String) As Action(Of Form)()
+        Return Steps.Select(Function(s) If(s.StartsWith("Msg"), Answers.Click("OK"), Answers.SaveAs(IO.Path.Combine(mFolder, s)))).ToArray()
+    End Function
+
+    ''' <summary>Checks the values of the parameters (name, value, ...) in each saved part.</summary>
+    Private Sub AssertParameters(ByVal strFiles() As String, ByVal ParamArray Expected() As Object)
+        For Each strFile As String In strFiles
+            With Part(strFile).ComponentDefinition.Parameters
+                For i As Integer = 0 To Expected.Length - 1 Step 2
+                    Assert.True(Math.Abs(CDbl(Expected(i + 1)) - CDbl(.Item(Expected(i)).Value)) < 0.000001, strFile & " " & Expected(i) & " = " & CStr(.Item(Expected(i)).Value))
+                Next
+            End With
+        Next
+    End Sub
+
+    ''' <summary>The sub-assembly placed in the open assembly, as saved.</summary>
+    Private Function SubAssembly(ByVal strFile As String) As Inventor.AssemblyComponentDefinition
+        Assert.Equal(IO.Path.Combine(mFolder, strFile), mAssembly.ComponentDefinition.Occurrences(1).FileName)
+        Return CType(Inventor.Document.Load(IO.Path.Combine(mFolder, strFile), mApp), Inventor.AssemblyDocument).ComponentDefinition
+    End Function
+
+    ''' <summary>Each part is grounded in the sub-assembly, in the order built.</summary>
+    Private Sub AssertGroundedParts(ByVal oDef As Inventor.AssemblyComponentDefinition, ByVal ParamArray strFiles() As String)
+        Assert.Equal(strFiles.Select(Function(s) IO.Path.Combine(mFolder, s)), oDef.Occurrences.Cast(Of Inventor.ComponentOccurrence).Select(Function(o) o.FileName))
+        Assert.All(oDef.Occurrences.Cast(Of Inventor.ComponentOccurrence), Sub(o) Assert.True(o.Grounded))
+    End Sub
+
+    <Fact>
+    Public Sub Tab4_PipeToPipe_BuildsTwoPartsNumberedInASubAssembly()
+        OpenTool()
+        Type("TextBox27", "D", "TextBox28", "", "TextBox84", "3", "TextBox8", "1", "TextBox16", "100", "TextBox18", "5", "TextBox20", "200", "TextBox21", "90", "TextBox26", "3", "TextBox29", "150",
+             "TextBox30", "45", "TextBox31", "250", "TextBox32", "30", "TextBox33", "300", "TextBox34", "40", "TextBox35", "60")
+        CType(Find(mTool, "CheckBox1"), CheckBox).Checked = True
+        CType(Find(mTool, "CheckBox2"), CheckBox).Checked = True
+        Dim oAnswers As Answers = Create("TabPage4", "Button6", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        Assert.Equal({Setting("Msg_05"), Setting("Msg_06"), Setting("Msg_07")}, oAnswers.Messages)
+        Assert.Equal({"D001", "D002", "D000"}, Answers.Proposed)
+        AssertParameters({"a.ipt", "b.ipt"}, "MD1", 30, "MD2", 25, "ML", 10, "MSpara", 0.5, "SD", 15, "SL", 20, "SSpara", 0.3, "SUhelSpary", Math.PI / 2,
+                         "S_Z", 6, "S_Y", 4, "SUhelTrubkyX", Math.PI / 6, "SUhelTrubkyZ", Math.PI / 4, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+        Assert.True(mTool.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Tab5_PipeToPipe_TakesOneDiameterForBoth()
+        OpenTool()
+        Type("TextBox8", "2", "TextBox19", "5", "TextBox36", "60", "TextBox37", "40", "TextBox38", "300", "TextBox39", "30", "TextBox41", "45", "TextBox42", "150", "TextBox43", "3", "TextBox44", "90", "TextBox45", "200", "TextBox46", "100")
+        Create("TabPage5", "Button7", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        AssertParameters({"a.ipt", "b.ipt"}, "MD1", 30, "MD2", 30, "ML", 10, "MSpara", 0.5, "SD", 15, "SL", 20, "SSpara", 0.3, "S_Z", 6, "S_Y", 4, "TL_", 0.2)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab6_BuildsTwoPartsWithTheRectangularEntry()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox40", "200", "TextBox58", "100", "TextBox57", "500", "TextBox56", "400", "TextBox55", "40", "TextBox54", "8", "TextBox53", "5", "TextBox52", "150",
+             "TextBox51", "90", "TextBox50", "3", "TextBox49", "30", "TextBox48", "45", "TextBox47", "60")
+        Create("TabPage6", "Button1", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        AssertParameters({"a.ipt", "b.ipt"}, "MA_", 50, "MB_", 40, "ML", 10, "MSpara", 0.5, "MSparaX", 0.8, "SD", 15, "SL", 20, "SSpara", 0.3, "SUhelSpary", Math.PI / 2, "S_Z", 6, "S_Y", 4, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab7_BuildsTwoPartsWithBothRectangles()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox72", "5", "TextBox71", "500", "TextBox70", "400", "TextBox69", "100", "TextBox68", "60", "TextBox67", "300", "TextBox66", "30", "TextBox65", "2",
+             "TextBox64", "3", "TextBox63", "40", "TextBox62", "8", "TextBox61", "200", "TextBox60", "250", "TextBox59", "45")
+        Create("TabPage7", "Button5", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        AssertParameters({"a.ipt", "b.ipt"}, "MA_", 50, "MB_", 40, "ML", 10, "MSpara", 0.5, "MSparaX", 0.8, "SA_", 30, "SB_", 25, "SSpara", 0.3, "SSparaX", 0.2, "S_Z", 6, "S_Y", 4, "SUhelTrubkyZ", Math.PI / 4, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab8_Elbow_BuildsOnePartASegmentEachTiedToTheOneBefore()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox73", "300", "TextBox74", "200", "TextBox75", "90", "TextBox76", "3", "TextBox77", "5", "TextBox78", "400")
+        Create("TabPage8", "Button8", Build("Msg_08", "s1.ipt", "Msg_08", "s2.ipt", "Msg_08", "s3.ipt", "Msg_07", "koleno.iam"))
+        AssertParameters({"s1.ipt", "s2.ipt", "s3.ipt"}, "VstupniPrumer", 30, "VystupniPrumer", 20, "UhelSegmentu", Math.PI / 4, "Radius", 40, "MSpara", 0.5, "PocetSegmentu", 3, "TL_", 0.1)
+        AssertParameters({"s3.ipt"}, "PoradiSegmentu", 3)
+        Dim oDef As Inventor.AssemblyComponentDefinition = SubAssembly("koleno.iam")
+        Assert.Equal(3, oDef.Occurrences.Count)
+        Dim strConstraints = oDef.Constraints.Cast(Of Inventor.AssemblyConstraint).Select(Function(c) String.Join(" ", c.Kind, c.EntityOne.ContainingOccurrence.Name, c.EntityOne.Name, c.EntityTwo.ContainingOccurrence.Name, c.EntityTwo.Name))
+        Assert.Equal({"Flush s1:1 XY Plane s2:1 XY Plane", "Flush s1:1 WPl_2 s2:1 WPl_1", "Mate s1:1 WPo_2 s2:1 WPo_1",
+                      "Flush s2:1 XY Plane s3:1 XY Plane", "Flush s2:1 WPl_2 s3:1 WPl_1", "Mate s2:1 WPo_2 s3:1 WPo_1"}, strConstraints)
+    End Sub
+
+    <Fact>
+    Public Sub Tab8_Elbow_RefusesOneSegment()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox73", "300", "TextBox74", "200", "TextBox75", "90", "TextBox76", "1", "TextBox77", "5", "TextBox78", "400")
+        Dim oAnswers As Answers = Create("TabPage8", "Button8", Answers.Click("OK"))
+        Assert.Equal({Setting("Msg_15")}, oAnswers.Messages)
+        Assert.Equal(0, mAssembly.ComponentDefinition.Occurrences.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Tab9_Compensator_PlacesOnePartSixTimesTurned60DegreesMore()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox79", "300", "TextBox80", "400", "TextBox81", "100")
+        Create("TabPage9", "Button9", Build("Msg_09", "k.ipt", "Msg_07", "k.iam"))
+        AssertParameters({"k.ipt"}, "PRUMER", 30, "VNEJSI_ROZMER", 40, "VYSKA", 10, "IndexSegmentu", 1, "TL_", 0.1)
+        Dim oOccurrences = SubAssembly("k.iam").Occurrences.Cast(Of Inventor.ComponentOccurrence).ToList()
+        Assert.Equal(6, oOccurrences.Count)
+        Assert.Equal({True, False, False, False, False, False}, oOccurrences.Select(Function(o) o.Grounded))
+        For i As Integer = 0 To 5
+            Dim dAngle As Double = (i + 1) * Math.PI / 3
+            Assert.Equal(Math.Cos(dAngle), oOccurrences(i).Transformation.Cell(1, 1), 9)
+            Assert.Equal(Math.Sin(dAngle), oOccurrences(i).Transformation.Cell(2, 1), 9)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Tab10_YPiece_BuildsThreeParts()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox85", "300", "TextBox86", "100", "TextBox87", "5", "TextBox88", "90", "TextBox90", "200", "TextBox91", "3", "TextBox92", "60",
+             "TextBox94", "150", "TextBox95", "4", "TextBox96", "30", "TextBox97", "45", "TextBox98", "20")
+        Create("TabPage10", "Button13", Build("Msg_10", "y1.ipt", "Msg_11", "y2.ipt", "Msg_12", "y3.ipt", "y.iam"))
+        AssertParameters({"y1.ipt", "y2.ipt", "y3.ipt"}, "MD", 30, "ML", 10, "MSpara", 0.5, "MUhelSpary", Math.PI / 2, "SL", 20, "SSpara", 0.3, "SUhelSpary", Math.PI / 3,
+                         "SUhel", Math.PI / 4, "TL", 15, "TSpara", 0.4, "TUhelSpary", Math.PI / 6, "TUhel", Math.PI / 9, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("y.iam"), "y1.ipt", "y2.ipt", "y3.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab11_BuildsTwoParts()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox89", "100", "TextBox93", "300", "TextBox99", "45", "TextBox100", "40", "TextBox101", "90", "TextBox102", "5", "TextBox103", "200",
+             "TextBox104", "30", "TextBox105", "2", "TextBox106", "250", "TextBox107", "3", "TextBox108", "350", "TextBox109", "60")
+        Create("TabPage11", "Button14", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        AssertParameters({"a.ipt", "b.ipt"}, "MD1", 30, "ML", 10, "MSpara", 0.5, "MUhelSpary", Math.PI / 2, "SA_", 25, "SB_", 35, "SL", 20, "SSpara", 0.3, "SSparaX", 0.2,
+                         "S_Z", 6, "S_Y", 4, "SUhelTrubkyX", Math.PI / 6, "SUhelTrubkyZ", Math.PI / 4, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab12_Chute_BuildsTwoParts()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox212", "150", "TextBox213", "40", "TextBox214", "200", "TextBox216", "100", "TextBox217", "90", "TextBox218", "3", "TextBox219", "5", "TextBox223", "500")
+        Create("TabPage12", "Button27", Build("Msg_05", "a.ipt", "Msg_06", "b.ipt", "Msg_07", "ab.iam"))
+        AssertParameters({"a.ipt", "b.ipt"}, "MD1", 50, "ML", 10, "MSpara", 0.5, "MUhelSpary", Math.PI / 2, "SD", 15, "S_X", 4, "SL", 20, "SSpara", 0.3, "TL_", 0.1)
+        AssertGroundedParts(SubAssembly("ab.iam"), "a.ipt", "b.ipt")
+    End Sub
+
+    <Fact>
+    Public Sub Tab12_Chute_AnsweredNoWhenTheEntriesClash_BuildsNothing()
+        OpenTool()
+        Dim nDocuments As Integer = mApp.Documents.Count
+        Type("TextBox8", "1", "TextBox212", "400", "TextBox213", "100", "TextBox223", "500")
+        Dim oAnswers As Answers = Create("TabPage12", "Button27", Answers.Click("No"))
+        Assert.Equal({Setting("Msg_16")}, oAnswers.Messages)
+        Assert.Equal(nDocuments, mApp.Documents.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledSave_StopsTheBuild()
+        OpenTool()
+        Type("TextBox8", "1", "TextBox79", "300", "TextBox80", "400", "TextBox81", "100")
+        Create("TabPage9", "Button9", Answers.Click("OK"), Answers.Cancel)
+        Assert.Equal(0, mAssembly.ComponentDefinition.Occurrences.Count)
+        Assert.Empty(IO.Directory.GetFiles(mFolder, "*.ipt"))
+    End Sub
+
 End Class
