@@ -16,6 +16,11 @@ Public Class ToolTests
     Private ReadOnly mFolder As String = IO.Path.GetDirectoryName(mAssembly.FullFileName)
     Private mTool As Form1
 
+    ''' <summary>Each test starts as a new user does, with no texts saved in the registry.</summary>
+    Public Sub New()
+        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\PRITENOR\SheetMetalParts\Settings", False)
+    End Sub
+
     Private Function OpenTool() As Form1
         Form1.ThisApplication = mApp
         mTool = New Form1
@@ -54,7 +59,9 @@ Public Class ToolTests
 
     <Fact>
     Public Sub Open_BringsBackSavedTextsCaptionsAndTheHiddenTemplate()
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\PRITENOR\SheetMetalParts\Settings", "TextBox12", "425")
+        OpenTool()
+        Type("TextBox12", "425")
+        mTool.Close()
         OpenTool()
         Assert.Equal("425", Find(mTool, "TextBox12").Text)
         Assert.Equal(Setting("SqareCircle"), Find(mTool, "TabPage1").Text)
