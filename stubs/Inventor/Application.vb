@@ -166,7 +166,7 @@ Namespace Inventor
                 Optional ByVal ButtonDisplay As ButtonDisplayEnum = ButtonDisplayEnum.kDisplayTextInLearningMode) As ButtonDefinition
             ' As the host does, an internal name can be defined only once.
             If mItems.ContainsKey(InternalName) Then Throw New ArgumentException("Control definition already exists: " & InternalName)
-            Dim oDef As New ButtonDefinition(DisplayName, InternalName, DescriptionText, StandardIcon, LargeIcon)
+            Dim oDef As New ButtonDefinition(DisplayName, InternalName, StandardIcon)
             mItems.Add(InternalName, oDef)
             Return oDef
         End Function
@@ -182,16 +182,12 @@ Namespace Inventor
         Public Event OnExecute(ByVal Context As NameValueMap)
         Public ReadOnly DisplayName As String
         Public ReadOnly InternalName As String
-        Public ReadOnly DescriptionText As String
         Public ReadOnly StandardIcon As Object
-        Public ReadOnly LargeIcon As Object
 
-        Public Sub New(ByVal strDisplayName As String, ByVal strInternalName As String, ByVal strDescription As String, ByVal oStandardIcon As Object, ByVal oLargeIcon As Object)
+        Public Sub New(ByVal strDisplayName As String, ByVal strInternalName As String, ByVal oStandardIcon As Object)
             DisplayName = strDisplayName
             InternalName = strInternalName
-            DescriptionText = strDescription
             StandardIcon = oStandardIcon
-            LargeIcon = oLargeIcon
         End Sub
 
         ''' <summary>What the host does when the user clicks the button.</summary>
@@ -219,7 +215,7 @@ Namespace Inventor
 
         Public Function Add(ByVal DisplayName As String, ByVal InternalName As String, Optional ByVal BarType As CommandBarTypeEnum = CommandBarTypeEnum.kRegularCmdBar) As CommandBar
             If mItems.ContainsKey(InternalName) Then Throw New ArgumentException("Command bar already exists: " & InternalName)
-            Dim oBar As New CommandBar(DisplayName)
+            Dim oBar As New CommandBar
             mItems.Add(InternalName, oBar)
             Return oBar
         End Function
@@ -232,11 +228,7 @@ Namespace Inventor
     End Class
 
     Public Class CommandBar
-        Public ReadOnly DisplayName As String
         Private mControls As New CommandBarControls
-        Public Sub New(ByVal strDisplayName As String)
-            DisplayName = strDisplayName
-        End Sub
         Public ReadOnly Property Controls() As CommandBarControls
             Get
                 Return mControls

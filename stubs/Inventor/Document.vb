@@ -102,12 +102,6 @@ Namespace Inventor
             End Get
         End Property
 
-        Public ReadOnly Property DisplayName() As String
-            Get
-                Return IO.Path.GetFileName(FullFileName)
-            End Get
-        End Property
-
         ''' <summary>Paths may come with Windows separators; on this machine they are turned into its own.</summary>
         Public Shared Function NormalizePath(ByVal FileName As String) As String
             Return IO.Path.GetFullPath(FileName.Replace("\"c, IO.Path.DirectorySeparatorChar))
@@ -147,10 +141,6 @@ Namespace Inventor
                 FullFileName = strFile
                 FileSaveCounter += 1
             End If
-        End Sub
-
-        Public Sub Save()
-            SaveAs(FullFileName, False)
         End Sub
 
         ''' <summary>Closes the document; this stand-in never asks to save, whatever SkipSave says.</summary>
