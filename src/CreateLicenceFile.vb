@@ -163,8 +163,12 @@ Public Class CreateLicenceFile
 
         EvtLog.WriteLine("END", InventorLog.LoggingLevel.Debug, True, False, True)
 
-        ' Opens the add-in folder so the user can find the file to send.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath)
+        ' Opens the add-in folder so the user can find the file to send. Where the folder cannot be
+        ' opened, the message below still says where the file is.
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath)
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
         MsgBox(My.Settings.msg_LicenceFileCreated & vbNewLine & _
                LicenceFile & vbNewLine & _
                My.Settings.msg_LicenceSend1 & vbNewLine & vbNewLine & _

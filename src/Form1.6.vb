@@ -16,15 +16,9 @@ Partial Public Class Form1
         Else
             UpdateParams(sender)
 
-            ' This must be captured before Documents.Add. Add with True makes the new document
-            ' active, and ActiveDocument is read again right after it.
-            Dim oActiveDoc As AssemblyDocument = ThisApplication.ActiveDocument
-            ThisApplication.Documents.Add(Inventor.DocumentTypeEnum.kAssemblyDocumentObject, "", True)
-            Dim ASMDoc As AssemblyDocument = ThisApplication.ActiveDocument
-
             Dim UhelSegmentu As Double
-            ' A single segment is refused. The general formula would divide by zero. Zero or fewer
-            ' segments fall to Case Else, skip the loop and save an assembly with no parts.
+            ' A single segment is refused before anything is created. The general formula would divide
+            ' by zero. Zero or fewer segments fall to Case Else, skip the loop and save an assembly with no parts.
             Select Case PocetSegmentu
                 Case 1
                     MsgBox(My.Settings.Msg_15, 0)
@@ -36,6 +30,12 @@ Partial Public Class Form1
                     ' segments give the full angle, the same value this line would give.
                     UhelSegmentu = SevrenyUhel / (PocetSegmentu - 1)
             End Select
+
+            ' This must be captured before Documents.Add. Add with True makes the new document
+            ' active, and ActiveDocument is read again right after it.
+            Dim oActiveDoc As AssemblyDocument = ThisApplication.ActiveDocument
+            ThisApplication.Documents.Add(Inventor.DocumentTypeEnum.kAssemblyDocumentObject, "", True)
+            Dim ASMDoc As AssemblyDocument = ThisApplication.ActiveDocument
 
             ' Cnt is 1-based. It becomes the template's PoradiSegmentu and the number passed to
             ' SavePartTo, so each segment gets its own number.

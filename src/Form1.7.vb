@@ -1,4 +1,4 @@
-Imports Inventor
+﻿Imports Inventor
 Imports System.Reflection
 Imports Microsoft.Win32
 
@@ -490,10 +490,11 @@ Partial Public Class Form1
 
     Private Function RegRootExist() As Boolean
         Try
-            ' GetValue returns Nothing when the key is missing, which CBool turns into False. A
-            ' missing value returns the default True, and a non-boolean value throws and yields
-            ' False. So in practice this tests whether the key exists.
-            Return CBool(Registry.GetValue(RegRoot & "\Settings", "(Výchozí)", True))
+            ' OpenSubKey gives Nothing when the key is missing (GetValue cannot tell: Mono returns its
+            ' default for a missing key as for a missing value). RegRoot lies under HKEY_LOCAL_MACHINE.
+            Using oKey As RegistryKey = Registry.LocalMachine.OpenSubKey(Mid(RegRoot, Len("HKEY_LOCAL_MACHINE\") + 1) & "\Settings")
+                Return oKey IsNot Nothing
+            End Using
         Catch
             Return False
         End Try
@@ -621,7 +622,7 @@ Partial Public Class Form1
         TabPage8.Text = My.Settings.Elbow
         TabPage9.Text = My.Settings.Comp
         TabPage10.Text = My.Settings.CylY
-        TabPage11.Text = My.Settings.SqrCyl
+        TabPage11.Text = My.Settings.CylSqr
         TabPage12.Text = My.Settings.Chute
 
         Dim InventorPath As String = My.Application.Info.DirectoryPath

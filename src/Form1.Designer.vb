@@ -3516,12 +3516,12 @@ Partial Class Form1
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Label1)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "CylSqr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "MainTitle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(952, 763)
         Me.MinimumSize = New System.Drawing.Size(952, 763)
         Me.Name = "Form1"
-        Me.Text = My.MySettings.Default.CylSqr
+        Me.Text = My.MySettings.Default.MainTitle
         Me.TabPage13.ResumeLayout(False)
         Me.TabPage13.PerformLayout()
         CType(Me.PictureBox12, System.ComponentModel.ISupportInitialize).EndInit()

@@ -45,9 +45,13 @@ Public Class AddInTests
         Assert.Equal({"MessageBoxForm"}, oAnswers.Windows)
     End Sub
 
+    ''' <summary>The request form the host showed, disposed by the test as the host does not.</summary>
+    Private mRequest As Form
+
     ''' <summary>Fills the request form; Create is clicked with the e-mail given.</summary>
     Private Function FillRequest(ByVal strEMail As String) As Action(Of Form)
         Return Sub(oForm As Form)
+                   mRequest = oForm
                    Assert.Equal("400-12345678", Find(oForm, "tbAISerialNumber").Text)
                    For Each strBox As String In {"tbCompany", "tbAddress", "tbCity", "tbFirstName", "tbSecondName"}
                        Find(oForm, strBox).Text = "Novak"
@@ -55,13 +59,8 @@ Public Class AddInTests
                    Find(oForm, "tbPhone").Text = "123456789"
                    Find(oForm, "tbEMail").Text = strEMail
                    Find(oForm, "tbEMail").Focus()
-                   Try
-                       CType(Find(oForm, "Button1"), Button).PerformClick()
-                   Catch ex As System.ComponentModel.Win32Exception
-                       ' Mono cannot open a folder (Process.Start of a folder fails even with xdg-open): the
-                       ' request is written by then, and the message after it is not reached.
-                       oForm.Close()
-                   End Try
+                   ' Clicked once this answer has returned, so that the message it brings up is answered too.
+                   oForm.BeginInvoke(Sub() CType(Find(oForm, "Button1"), Button).PerformClick())
                End Sub
     End Function
 
@@ -70,8 +69,11 @@ Public Class AddInTests
         IO.File.Delete(LicenceFile)
         Dim oApp As Inventor.Application = StartHost()
         Load(oApp)
-        Dim oAnswers As New Answers(Answers.Click("OK"), FillRequest("jan@novak.cz"))
+        Dim oAnswers As New Answers(Answers.Click("OK"), FillRequest("jan@novak.cz"), Answers.Click("OK"))
         Click(oApp, oAnswers)
+        Assert.StartsWith(Setting("msg_LicenceFileCreated") & vbNewLine & AddInFolder & "\Licence.lic" & vbNewLine, oAnswers.Messages.Last())
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is SheetMetalParts.CreateLicenceFile)
+        mRequest.Dispose()
 
         Dim strLines() As String = IO.File.ReadAllLines(LicenceFile)
         Assert.Equal(12, strLines.Length)

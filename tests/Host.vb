@@ -20,10 +20,16 @@ Friend Module Host
         Return oApp
     End Function
 
-    ''' <summary>A value of the add-in's settings, as its windows show it.</summary>
+    ''' <summary>The add-in's settings (My.Settings).</summary>
+    Friend Function Settings() As Configuration.ApplicationSettingsBase
+        Return GetType(SheetMetalParts.SheetMetalParts.StandardAddInServer).Assembly.GetType("SheetMetalParts.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
+    End Function
+
+    ''' <summary>A value of the add-in's settings, as its windows show it; a blank one fails.</summary>
     Friend Function Setting(ByVal strName As String) As String
-        Dim oSettings As Object = GetType(SheetMetalParts.SheetMetalParts.StandardAddInServer).Assembly.GetType("SheetMetalParts.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
-        Return CStr(CType(oSettings, Configuration.ApplicationSettingsBase)(strName))
+        Dim strValue As String = CStr(Settings()(strName))
+        If strValue = "" Then Throw New InvalidOperationException("The setting " & strName & " is blank")
+        Return strValue
     End Function
 
     ''' <summary>A control of a form by name, wherever it sits.</summary>

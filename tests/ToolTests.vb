@@ -60,11 +60,14 @@ Public Class ToolTests
     <Fact>
     Public Sub Open_BringsBackSavedTextsCaptionsAndTheHiddenTemplate()
         OpenTool()
+        Assert.Equal("10", Find(mTool, "TextBox1").Text)
         Type("TextBox12", "425")
         mTool.Close()
+        ' Closing saved the settings: the next start reads them back.
+        Settings().Reload()
         OpenTool()
         Assert.Equal("425", Find(mTool, "TextBox12").Text)
-        Assert.Equal(Setting("SqareCircle"), Find(mTool, "TabPage1").Text)
+        Assert.Equal({"Sheet metal parts", "Obdélník - Kruh", "Válec - Obdélník", "Vytvořit"}, {mTool.Text, Find(mTool, "TabPage1").Text, Find(mTool, "TabPage11").Text, Find(mTool, "Button2").Text})
         Assert.Equal(Setting("Chute"), Find(mTool, "TabPage12").Text)
         Assert.Contains(mApp.Documents.Cast(Of Inventor.Document), Function(d) d.FullFileName = IO.Path.Combine(AddInFolder, "GeneralTemplate.ipt"))
         Assert.Same(mAssembly, mApp.ActiveDocument)
@@ -266,12 +269,16 @@ Public Class ToolTests
     End Sub
 
     <Fact>
-    Public Sub Tab8_Elbow_RefusesOneSegment()
+    Public Sub Tab8_Elbow_RefusesOneSegmentBeforeCreatingAnything()
         OpenTool()
+        Dim nDocuments As Integer = mApp.Documents.Count
         Type("TextBox8", "1", "TextBox73", "300", "TextBox74", "200", "TextBox75", "90", "TextBox76", "1", "TextBox77", "5", "TextBox78", "400")
         Dim oAnswers As Answers = Create("TabPage8", "Button8", Answers.Click("OK"))
         Assert.Equal({Setting("Msg_15")}, oAnswers.Messages)
-        Assert.Equal(0, mAssembly.ComponentDefinition.Occurrences.Count)
+        Assert.Equal(nDocuments, mApp.Documents.Count)
+        Type("TextBox76", "3")
+        Create("TabPage8", "Button8", Build("Msg_08", "s1.ipt", "Msg_08", "s2.ipt", "Msg_08", "s3.ipt", "Msg_07", "koleno.iam"))
+        Assert.Equal(3, SubAssembly("koleno.iam").Occurrences.Count)
     End Sub
 
     <Fact>
