@@ -1,4 +1,4 @@
-﻿Imports Inventor
+Imports Inventor
 Imports System.Reflection
 Imports Microsoft.Win32
 
