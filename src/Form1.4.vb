@@ -258,6 +258,7 @@ Partial Public Class Form1
         ' below needs it.
         If PartDoc.SubType <> "{9C464203-9BAE-11D3-8BAD-0060B0CE6BB4}" Then
             MsgBox(My.Settings.Msg_01)
+            PartDoc.Close(SkipSave:=True)
             Exit Sub
 
         End If

@@ -441,15 +441,16 @@ Partial Public Class Form1
         oCamera = oView.Camera
 
         oCamera.ViewOrientationType = ViewOrientationTypeEnum.kIsoTopRightViewOrientation
-        ' Apply the orientation before Fit, so fitting works on the isometric view.
-        oCamera.Apply()
+        ' Fit works on the camera's isometric orientation; Apply then shows both.
         oCamera.Fit()
+        oCamera.Apply()
     End Sub
 
     'Ulozeni vsech Controls
     Public Sub AllControlsSave(ByVal ParentControl As Control, Optional ByVal FirstTime As Boolean = True)
         ' The settings file is emptied only on the top-level call, because recursive calls pass
-        ' False.
+        ' False. Its folder is made first where it is missing, as writing the file needs it.
+        If FirstTime = True Then My.Computer.FileSystem.CreateDirectory("C:\Temp")
         If FirstTime = True Then My.Computer.FileSystem.WriteAllText("C:\Temp\SMP.set", "", False)
 
         Dim ceControl As Control
@@ -524,9 +525,8 @@ Partial Public Class Form1
 
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ' The Catch covers the case where the template is already closed or was never opened
-            ' under this name.
-            ThisApplication.Documents.ItemByName(My.Settings.TemplatePath & "GeneralTemplate.ipt").Close()
+            ' The Catch covers the case where FormClosing has already closed the template.
+            oGeneralTemplate.Close()
         Catch
         End Try
     End Sub
@@ -536,7 +536,7 @@ Partial Public Class Form1
         Try
             My.Settings.Save()
             AllControlsSave(TabControl1)
-            ThisApplication.Documents.ItemByName(My.Settings.TemplatePath & "GeneralTemplate.ipt").Close()
+            oGeneralTemplate.Close()
         Catch
 
         End Try

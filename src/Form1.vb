@@ -59,7 +59,8 @@ Partial Public Class Form1
         Dim oSheetMetalCompDef As SheetMetalComponentDefinition
 
         ' The list is rebuilt from the document on every focus, so it always matches the current
-        ' styles and never piles up duplicates.
+        ' styles and never piles up duplicates. The style picked before is picked again below.
+        Dim strStyle As String = ComboBox1.Text
         ComboBox1.Items.Clear()
 
         With oGeneralTemplate
@@ -81,8 +82,15 @@ Partial Public Class Form1
 
             ' This assumes the part has at least one style. Setting the index raises
             ' SelectedIndexChanged, which fills the thickness, k-factor, radius and unfold fields
-            ' for the first style.
-            ComboBox1.SelectedIndex = 0
+            ' for the first style. A style picked before is picked again without that event, so
+            ' the values typed into those fields stay.
+            If ComboBox1.Items.Contains(strStyle) Then
+                RemoveHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
+                ComboBox1.SelectedItem = strStyle
+                AddHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
+            Else
+                ComboBox1.SelectedIndex = 0
+            End If
 
         End With
 
@@ -117,9 +125,7 @@ Partial Public Class Form1
     Private Sub ComboBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.GotFocus
 
         Dim oMaterial As Material
-        ' A Byte counter caps the loop at 255. A part with more materials overflows on the next
-        ' increment.
-        Dim k As Byte
+        Dim k As Integer
 
         ' The list is cleared first so that repeated focus does not add every material again.
         ComboBox2.Items.Clear()
@@ -149,13 +155,12 @@ Partial Public Class Form1
         oSheetMetalStyle = oSheetMetalCompDef.SheetMetalStyles(ComboBox1.Text)
 
         ' The text is converted implicitly, so non-numeric or empty text throws here, before any
-        ' parameter is changed.
-        dThickness = TextBox8.Text
-        ' The value is written as typed, without the division by 10 that the LostFocus handlers
-        ' apply to millimetre entries.
+        ' parameter is changed. Millimetres become the centimetres of the API, as in the LostFocus handlers.
+        dThickness = TextBox8.Text / 10
+        oSheetMetalStyle.Activate()
         oPartDoc.ComponentDefinition.Parameters.Item("Thickness").Value = dThickness
 
-        CObj(oSheetMetalStyle).ActiveUnfoldMethod.Value = TextBox10.Text
+        oSheetMetalStyle.UnfoldMethod.kFactor = TextBox10.Text
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

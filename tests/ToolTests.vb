@@ -62,6 +62,8 @@ Public Class ToolTests
         OpenTool()
         Assert.Equal("10", Find(mTool, "TextBox1").Text)
         Type("TextBox12", "425")
+        ' The texts are saved even where the folder of the emptied settings file is missing.
+        IO.Directory.Delete("C:/Temp", True)
         mTool.Close()
         ' Closing saved the settings: the next start reads them back.
         Settings().Reload()
@@ -82,6 +84,11 @@ Public Class ToolTests
         Assert.Equal({"Default", "Plech 0.8 mm", "Plech 2 mm"}, oStyles.Items.Cast(Of String))
         oStyles.SelectedIndex = 2
         Assert.Equal({"2", "0.33", "3 mm", "Bend Table"}, {"TextBox8", "TextBox10", "TextBox82", "TextBox83"}.Select(Function(s) Find(mTool, s).Text))
+        ' Coming back to the box keeps the picked style and what was typed since.
+        Type("TextBox8", "1.5")
+        oStyles.Focus()
+        Find(mTool, "ComboBox2").Focus()
+        Assert.Equal({"Plech 2 mm", "1.5"}, {oStyles.Text, Find(mTool, "TextBox8").Text})
     End Sub
 
     <Fact>

@@ -61,7 +61,8 @@ Public Class StandardAddInServer
 
         Try
             ' If any call in this block throws, the rest is skipped and the error is swallowed, so
-            ' the add-in still loads, possibly without its button or bar.
+            ' the add-in still loads, possibly without its bar; a definition left by an earlier load
+            ' is taken up again below, so its button still runs OnExecute.
             mButtonDefinition_Start = m_inventorApplication.CommandManager.ControlDefinitions.AddButtonDefinition( _
               "Sheet Metal Parts", "SMP_Start_IntName", CommandTypesEnum.kShapeEditCmdType, , My.Settings.Msg_13, My.Settings.Msg_13, oIcons, oIcons, ButtonDisplayEnum.kDisplayTextInLearningMode)
 
@@ -75,6 +76,7 @@ Public Class StandardAddInServer
             m_inventorApplication.UserInterfaceManager.CommandBars("AMxAssemblyPanelCmdBar").Controls.AddButton(mButtonDefinition_Start, 0)
 
         Catch
+            mButtonDefinition_Start = CType(m_inventorApplication.CommandManager.ControlDefinitions.Item("SMP_Start_IntName"), ButtonDefinition)
             Dim oCommBar = m_inventorApplication.UserInterfaceManager.CommandBars("SheetMetalParts_IntName")
         End Try
 
@@ -85,7 +87,9 @@ Public Class StandardAddInServer
     ''' </summary>
     Public Sub Deactivate() Implements Inventor.ApplicationAddInServer.Deactivate
 
-        ' This method is called by Inventor when the AddIn is unloaded.
+        ' This method is called by Inventor when the AddIn is unloaded. Releasing the button
+        ' definition unhooks its OnExecute handler.
+        mButtonDefinition_Start = Nothing
         System.Runtime.InteropServices.Marshal.ReleaseComObject(m_inventorApplication)
         m_inventorApplication = Nothing
 
@@ -168,8 +172,9 @@ Public Class StandardAddInServer
             settingsKey.SetValue(Nothing, "SheetMetalParts")
 
         Catch ex As Exception
-            ' Any failure only raises an assert dialog; nothing is rethrown to regasm.
+            ' A failure raises an assert dialog and is rethrown, so regasm reports it.
             Trace.Assert(False)
+            Throw
         Finally
             If settingsKey IsNot Nothing Then settingsKey.Close()
             If clsidKey IsNot Nothing Then clsidKey.Close()

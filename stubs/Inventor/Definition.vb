@@ -208,7 +208,7 @@ Namespace Inventor
 
     Public Class UnfoldMethod
         Inherits NamedItem
-        Public ReadOnly kFactor As String
+        Public kFactor As String
         Public Sub New(ByVal strName As String, ByVal strKFactor As String)
             MyBase.New(strName)
             kFactor = strKFactor
