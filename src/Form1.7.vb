@@ -450,8 +450,10 @@ Partial Public Class Form1
     Public Sub AllControlsSave(ByVal ParentControl As Control, Optional ByVal FirstTime As Boolean = True)
         ' The settings file is emptied only on the top-level call, because recursive calls pass
         ' False. Its folder is made first where it is missing, as writing the file needs it.
-        If FirstTime = True Then My.Computer.FileSystem.CreateDirectory("C:\Temp")
-        If FirstTime = True Then My.Computer.FileSystem.WriteAllText("C:\Temp\SMP.set", "", False)
+        If FirstTime = True Then
+            My.Computer.FileSystem.CreateDirectory("C:\Temp")
+            My.Computer.FileSystem.WriteAllText("C:\Temp\SMP.set", "", False)
+        End If
 
         Dim ceControl As Control
         Dim ctrlTextBox As System.Windows.Forms.TextBox
