@@ -19,7 +19,7 @@ Partial Public Class Form1
         Else
             ' Focusing every sibling control in turn runs any focus-change handlers before the
             ' module-level values below are read.
-            UpdateParams(CType(sender, Control))
+            UpdateParams(sender)
 
             Dim docAssembly As AssemblyDocument
             Dim docDuctFormer As PartDocument
@@ -28,12 +28,12 @@ Partial Public Class Form1
 
             ' Keep the starting assembly now, because each Documents.Add below makes the new
             ' document the active one.
-            docCurrentAssembly = CType(ThisApplication.ActiveDocument, AssemblyDocument)
+            docCurrentAssembly = ThisApplication.ActiveDocument
 
             ThisApplication.Documents.Add(DocumentTypeEnum.kAssemblyDocumentObject)
-            docAssembly = CType(ThisApplication.ActiveDocument, AssemblyDocument)
+            docAssembly = ThisApplication.ActiveDocument
             ThisApplication.Documents.Add(DocumentTypeEnum.kPartDocumentObject, TemplateFile, True)
-            docDuctFormer = CType(ThisApplication.ActiveDocument, PartDocument)
+            docDuctFormer = ThisApplication.ActiveDocument
 
             With docDuctFormer.ComponentDefinition.Parameters
                 .Item("MD1").Value = MD1
@@ -66,7 +66,7 @@ Partial Public Class Form1
             ' extension) plus a backslash, so "Duct.iam" gives a folder "Duct\" beside it. If the
             ' dialog is cancelled, the part is closed unsaved and the click ends, leaving the new
             ' assembly open.
-            If Not SavePartTo(docDuctFormer, Path, CStr(1)) = True Then Exit Sub
+            If Not SavePartTo(docDuctFormer, Path, "1") = True Then Exit Sub
 
             ' The part must be saved first, because the occurrence is added from the document's
             ' file name.
@@ -77,7 +77,7 @@ Partial Public Class Form1
 
             'Pasovka - pro Square na Round
             ThisApplication.Documents.Add(DocumentTypeEnum.kPartDocumentObject, STemplateFile, True)
-            docDuctFormer = CType(ThisApplication.ActiveDocument, PartDocument)
+            docDuctFormer = ThisApplication.ActiveDocument
 
             With docDuctFormer.ComponentDefinition.Parameters
                 .Item("MD1").Value = MD1
@@ -103,7 +103,7 @@ Partial Public Class Form1
 
             'Ulozeni dilu
             Path = Strings.Left(docCurrentAssembly.FullDocumentName, Len(docCurrentAssembly.FullDocumentName) - 4) & "\"
-            If Not SavePartTo(docDuctFormer, Path, CStr(2)) = True Then Exit Sub
+            If Not SavePartTo(docDuctFormer, Path, "2") = True Then Exit Sub
             PasteCompToAsm(docDuctFormer, docAssembly)
             ' Occurrences are 1-based and fill in insertion order, so index 2 is the fitting only
             ' while it is placed second.
@@ -115,7 +115,7 @@ Partial Public Class Form1
             Path = Strings.Left(docCurrentAssembly.FullDocumentName, Len(docCurrentAssembly.FullDocumentName) - 4) & "\"
             ' The assembly takes counter 0 and the two parts take 1 and 2. With numbering on,
             ' prefix "D", three digits and no suffix, this gives D000, D001 and D002.
-            If Not SaveAsmTo(docAssembly, Path, CStr(0)) = True Then Exit Sub
+            If Not SaveAsmTo(docAssembly, Path, "0") = True Then Exit Sub
             ' The saved subassembly goes into the assembly that was active at the start, and is
             ' then closed.
             PasteCompToAsm(docAssembly, docCurrentAssembly)
@@ -167,7 +167,7 @@ Partial Public Class Form1
                 .DefaultExt = ".ipt"
                 NumberOfDigits = CInt(TextBox84.Text)
                 If CheckBox1.Checked = True Then
-                    .FileName = TextBox27.Text & CountFormat(CStr(FileCounter), NumberOfDigits) & TextBox28.Text
+                    .FileName = TextBox27.Text & CountFormat(FileCounter, NumberOfDigits) & TextBox28.Text
                 Else
                     .FileName = TextBox27.Text & TextBox28.Text
                 End If
@@ -194,7 +194,7 @@ Partial Public Class Form1
 
             NumberOfDigits = CInt(TextBox84.Text)
             If CheckBox1.Checked = True Then
-                oFileDlg.FileName = TextBox27.Text & CountFormat(CStr(FileCounter), NumberOfDigits) & TextBox28.Text
+                oFileDlg.FileName = TextBox27.Text & CountFormat(FileCounter, NumberOfDigits) & TextBox28.Text
             Else
                 oFileDlg.FileName = TextBox27.Text & TextBox28.Text
             End If
@@ -425,7 +425,7 @@ Partial Public Class Form1
         End Try
 
         If CheckBox1.Checked = True Then
-            Label6.Text = TextBox27.Text & CountFormat(CStr(1), NumberOfDigits) & TextBox28.Text
+            Label6.Text = TextBox27.Text & CountFormat("1", NumberOfDigits) & TextBox28.Text
         Else
             Label6.Text = TextBox27.Text & TextBox28.Text
         End If

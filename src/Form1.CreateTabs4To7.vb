@@ -1,7 +1,6 @@
 Imports Inventor
 Imports Microsoft.Win32
 Imports VB = Microsoft.VisualBasic
-Imports Autodesk
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

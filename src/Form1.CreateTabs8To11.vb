@@ -12,7 +12,7 @@ Partial Public Class Form1
         If LegalEnvironment() = False Then Exit Sub
 
         If ThisApplication.ActiveDocument.Type <> Inventor.ObjectTypeEnum.kAssemblyDocumentObject Then
-            MsgBox(My.Settings.Msg_04, 0)
+            MsgBox(My.Settings.Msg_04, MsgBoxStyle.OkOnly)
         Else
             UpdateParams(sender)
 
@@ -21,7 +21,7 @@ Partial Public Class Form1
             ' by zero. Zero or fewer segments fall to Case Else, skip the loop and save an assembly with no parts.
             Select Case PocetSegmentu
                 Case 1
-                    MsgBox(My.Settings.Msg_15, 0)
+                    MsgBox(My.Settings.Msg_15, MsgBoxStyle.OkOnly)
                     Exit Sub
                 Case 2
                     UhelSegmentu = SevrenyUhel
@@ -40,7 +40,7 @@ Partial Public Class Form1
             ' Cnt is 1-based. It becomes the template's PoradiSegmentu and the number passed to
             ' SavePartTo, so each segment gets its own number.
             For Cnt As Double = 1 To PocetSegmentu
-                MsgBox(My.Settings.Msg_08, 0)
+                MsgBox(My.Settings.Msg_08, MsgBoxStyle.OkOnly)
                 ThisApplication.Documents.Add(Inventor.DocumentTypeEnum.kPartDocumentObject, TemplateFile, True)
                 Dim PartDoc As PartDocument = ThisApplication.ActiveDocument
                 PartDoc.ComponentDefinition.Parameters("VstupniPrumer").Value = PocatecniPrumer
@@ -52,7 +52,7 @@ Partial Public Class Form1
                 PartDoc.ComponentDefinition.Parameters("PocetSegmentu").Value = PocetSegmentu
 
                 ' *** TL *** Povrcholova rovina
-                If (TextBox8.Text <> "" Or 0) Then
+                If TextBox8.Text <> "" Then
                     ' The entered value is divided by 10 before being set. For example, "15" gives
                     ' 1.5.
                     PartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
@@ -81,7 +81,7 @@ Partial Public Class Form1
                 PartDoc.Close(SkipSave:=False)
             Next
 
-            MsgBox(My.Settings.Msg_07, 0)
+            MsgBox(My.Settings.Msg_07, MsgBoxStyle.OkOnly)
             Dim FName1 As String
             FName1 = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -105,7 +105,7 @@ Partial Public Class Form1
         If LegalEnvironment() = False Then Exit Sub
 
         If ThisApplication.ActiveDocument.Type <> Inventor.ObjectTypeEnum.kAssemblyDocumentObject Then
-            MsgBox(My.Settings.Msg_04, 0)
+            MsgBox(My.Settings.Msg_04, MsgBoxStyle.OkOnly)
         Else
             UpdateParams(sender)
 
@@ -123,7 +123,7 @@ Partial Public Class Form1
             PartDoc.ComponentDefinition.Parameters("IndexSegmentu").Value = 1
 
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -135,7 +135,7 @@ Partial Public Class Form1
             PartDoc.Update()
             IsoView()
 
-            MsgBox(My.Settings.Msg_09, 0)
+            MsgBox(My.Settings.Msg_09, MsgBoxStyle.OkOnly)
             Dim FName As String
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -161,7 +161,7 @@ Partial Public Class Form1
                 PartDoc.Close(SkipSave:=False)
             Next
 
-            MsgBox(My.Settings.Msg_07, 0)
+            MsgBox(My.Settings.Msg_07, MsgBoxStyle.OkOnly)
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
             If SaveAsmTo(ASMDoc, FName, 0, True) <> True Then Exit Sub
@@ -183,7 +183,7 @@ Partial Public Class Form1
         If LegalEnvironment() = False Then Exit Sub
 
         If ThisApplication.ActiveDocument.Type <> Inventor.ObjectTypeEnum.kAssemblyDocumentObject Then
-            MsgBox(My.Settings.Msg_04, 0)
+            MsgBox(My.Settings.Msg_04, MsgBoxStyle.OkOnly)
         Else
             UpdateParams(sender)
 
@@ -212,7 +212,7 @@ Partial Public Class Form1
             PartDoc.ComponentDefinition.Parameters("TUhel").Value = TUhelTrubkyZ
 
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -224,7 +224,7 @@ Partial Public Class Form1
             PartDoc.Update()
             IsoView()
 
-            MsgBox(My.Settings.Msg_10, 0)
+            MsgBox(My.Settings.Msg_10, MsgBoxStyle.OkOnly)
             Dim FName As String
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -261,7 +261,7 @@ Partial Public Class Form1
             SPartDoc.ComponentDefinition.Parameters("TUhel").Value = TUhelTrubkyZ
 
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 SPartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 SPartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -273,7 +273,7 @@ Partial Public Class Form1
             SPartDoc.Update()
             IsoView()
 
-            MsgBox(My.Settings.Msg_11, 0)
+            MsgBox(My.Settings.Msg_11, MsgBoxStyle.OkOnly)
 
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -304,7 +304,7 @@ Partial Public Class Form1
             TPartDoc.ComponentDefinition.Parameters("TUhelSpary").Value = TUhelSpary
             TPartDoc.ComponentDefinition.Parameters("TUhel").Value = TUhelTrubkyZ
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 TPartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 TPartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -315,7 +315,7 @@ Partial Public Class Form1
             TPartDoc.Update()
             IsoView()
 
-            MsgBox(My.Settings.Msg_12, 0)
+            MsgBox(My.Settings.Msg_12, MsgBoxStyle.OkOnly)
 
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -348,7 +348,7 @@ Partial Public Class Form1
         If LegalEnvironment() = False Then Exit Sub
 
         If ThisApplication.ActiveDocument.Type <> Inventor.ObjectTypeEnum.kAssemblyDocumentObject Then
-            MsgBox(My.Settings.Msg_04, 0)
+            MsgBox(My.Settings.Msg_04, MsgBoxStyle.OkOnly)
         Else
             UpdateParams(sender)
             Dim oActiveDoc As AssemblyDocument = ThisApplication.ActiveDocument
@@ -380,7 +380,7 @@ Partial Public Class Form1
             PartDoc.ComponentDefinition.Parameters("SUhelTrubkyZ").Value = SUhelTrubkyZ
 
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 PartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -390,7 +390,7 @@ Partial Public Class Form1
 
             PartDoc.Update()
             IsoView()
-            MsgBox(My.Settings.Msg_05, 0)
+            MsgBox(My.Settings.Msg_05, MsgBoxStyle.OkOnly)
 
             Dim FName As String
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
@@ -424,7 +424,7 @@ Partial Public Class Form1
             SPartDoc.ComponentDefinition.Parameters("SUhelTrubkyZ").Value = SUhelTrubkyZ
 
             ' *** TL *** Povrcholova rovina
-            If (TextBox8.Text <> "" Or 0) Then
+            If TextBox8.Text <> "" Then
                 SPartDoc.ComponentDefinition.Parameters("TL_").Value = TextBox8.Text / 10
             Else
                 SPartDoc.ComponentDefinition.Parameters("TL_").Value = 0.01 ' 1.0 mm
@@ -434,7 +434,7 @@ Partial Public Class Form1
 
             SPartDoc.Update()
             IsoView()
-            MsgBox(My.Settings.Msg_06, 0)
+            MsgBox(My.Settings.Msg_06, MsgBoxStyle.OkOnly)
 
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
@@ -449,7 +449,7 @@ Partial Public Class Form1
 
             ' ############  2. SESTAVA   #############
 
-            MsgBox(My.Settings.Msg_07, 0)
+            MsgBox(My.Settings.Msg_07, MsgBoxStyle.OkOnly)
 
             FName = Strings.Left(oActiveDoc.FullDocumentName, Len(oActiveDoc.FullDocumentName) - 4) + "\"
 
