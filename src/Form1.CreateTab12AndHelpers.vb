@@ -627,12 +627,12 @@ Partial Public Class Form1
         TabPage11.Text = My.Settings.CylSqr
         TabPage12.Text = My.Settings.Chute
 
-        Dim InventorPath As String = My.Application.Info.DirectoryPath
-        TemplatePath = InventorPath & "\Templates\"
+        Dim AddinPath As String = My.Application.Info.DirectoryPath
+        TemplatePath = AddinPath & "\Templates\"
         'Load GeneralTemplate
         Try
             ' Both branches keep a hidden part document in oGeneralTemplate.
-            oGeneralTemplate = ThisApplication.Documents.Open(InventorPath & "\GeneralTemplate.ipt", False)
+            oGeneralTemplate = ThisApplication.Documents.Open(AddinPath & "\GeneralTemplate.ipt", False)
         Catch e1 As Exception
             oGeneralTemplate = ThisApplication.Documents.Add(DocumentTypeEnum.kPartDocumentObject, ThisApplication.FileManager.GetTemplateFile(DocumentTypeEnum.kPartDocumentObject), False)
         End Try

@@ -91,11 +91,11 @@ Partial Public Class Form1
             ' characters, plus a backslash. For example, "C:\Work\Frame.iam" gives
             ' "C:\Work\Frame\". A full name shorter than four characters makes the length
             ' negative, and Left throws.
-            Dim FindName As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            Dim TargetPath As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
             ' When this save fails, the handler leaves at once. The new assembly and this part
             ' stay open, and the CheckBox2 close at the end is skipped.
-            If SavePartTo(Doc1, FindName, 1, True) = False Then Exit Sub
+            If SavePartTo(Doc1, TargetPath, 1, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc1, NewAsmDoc)
             ' The first part pasted into the still-empty new assembly is occurrence 1.
@@ -150,11 +150,11 @@ Partial Public Class Form1
 
 
             ' This is the same folder as for the first part, since AsmDoc is unchanged in between.
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
             ' A failure here leaves the first part saved and placed in the new assembly, which
             ' stays open.
-            If SavePartTo(Doc2, FindName, 2, True) = False Then Exit Sub
+            If SavePartTo(Doc2, TargetPath, 2, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc2, NewAsmDoc)
             ' Item is 1-based. Index 2 holds only while NewAsmDoc started empty and each
@@ -164,11 +164,11 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_07)
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
             ' The sub-assembly is saved before it is placed into AsmDoc. If this save fails, it is
             ' never placed.
-            If SaveAsmTo(NewAsmDoc, FindName, 0, True) = False Then Exit Sub
+            If SaveAsmTo(NewAsmDoc, TargetPath, 0, True) = False Then Exit Sub
 
             PasteCompToAsm(NewAsmDoc, AsmDoc)
 
@@ -249,9 +249,9 @@ Partial Public Class Form1
             MsgBox(My.Settings.Msg_05)
 
 
-            Dim FindName As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            Dim TargetPath As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc1, FindName, 1, True) = False Then Exit Sub
+            If SavePartTo(Doc1, TargetPath, 1, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc1, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(1).Grounded = True
@@ -302,9 +302,9 @@ Partial Public Class Form1
             MsgBox(My.Settings.Msg_06)
 
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc2, FindName, 2, True) = False Then Exit Sub
+            If SavePartTo(Doc2, TargetPath, 2, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc2, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(2).Grounded = True
@@ -312,9 +312,9 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_07)
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SaveAsmTo(NewAsmDoc, FindName, 0, True) = False Then Exit Sub
+            If SaveAsmTo(NewAsmDoc, TargetPath, 0, True) = False Then Exit Sub
 
             PasteCompToAsm(NewAsmDoc, AsmDoc)
 
@@ -392,9 +392,9 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_05)
 
-            Dim FindName As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            Dim TargetPath As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc1, FindName, 1, True) = False Then Exit Sub
+            If SavePartTo(Doc1, TargetPath, 1, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc1, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(1).Grounded = True
@@ -447,9 +447,9 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_06)
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc2, FindName, 2, True) = False Then Exit Sub
+            If SavePartTo(Doc2, TargetPath, 2, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc2, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(2).Grounded = True
@@ -457,9 +457,9 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_07)
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SaveAsmTo(NewAsmDoc, FindName, 0, True) = False Then Exit Sub
+            If SaveAsmTo(NewAsmDoc, TargetPath, 0, True) = False Then Exit Sub
 
             PasteCompToAsm(NewAsmDoc, AsmDoc)
 
@@ -535,9 +535,9 @@ Partial Public Class Form1
             MsgBox(My.Settings.Msg_05)
 
 
-            Dim FindName As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            Dim TargetPath As String = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc1, FindName, 1, True) = False Then Exit Sub
+            If SavePartTo(Doc1, TargetPath, 1, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc1, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(1).Grounded = True
@@ -585,9 +585,9 @@ Partial Public Class Form1
             MsgBox(My.Settings.Msg_06)
 
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SavePartTo(Doc2, FindName, 2, True) = False Then Exit Sub
+            If SavePartTo(Doc2, TargetPath, 2, True) = False Then Exit Sub
 
             PasteCompToAsm(Doc2, NewAsmDoc)
             NewAsmDoc.ComponentDefinition.Occurrences.Item(2).Grounded = True
@@ -595,9 +595,9 @@ Partial Public Class Form1
 
             MsgBox(My.Settings.Msg_07)
 
-            FindName = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
+            TargetPath = VB.Left(AsmDoc.FullDocumentName, Len(AsmDoc.FullDocumentName) - 4) & "\"
 
-            If SaveAsmTo(NewAsmDoc, FindName, 0, True) = False Then Exit Sub
+            If SaveAsmTo(NewAsmDoc, TargetPath, 0, True) = False Then Exit Sub
 
             PasteCompToAsm(NewAsmDoc, AsmDoc)
 

@@ -15,7 +15,7 @@ Partial Public Class Form1
 
     Private Sub TextBox108_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox108.LostFocus
         'TRUBKA
-        'D?lka
+        'Délka
         Try
             ' The text is late-bound and converted to Double using the current culture. Empty or
             ' non-numeric text throws, shows Msg_03 and leaves the field at its previous value.
@@ -247,9 +247,9 @@ Partial Public Class Form1
         PartDoc.ComponentDefinition.Parameters("B_").Value = MA 'Delka
         PartDoc.ComponentDefinition.Parameters("H_").Value = MB 'Sirka
         PartDoc.ComponentDefinition.Parameters("D_").Value = MD2 'Prumer 1
-        PartDoc.ComponentDefinition.Parameters("X_").Value = M_X 'Odsazeni na ose ??ez u x
-        PartDoc.ComponentDefinition.Parameters("Y_").Value = M_Y 'Odsazeni na ose ??ez u y
-        PartDoc.ComponentDefinition.Parameters("L_").Value = ML 'D?lka trubky
+        PartDoc.ComponentDefinition.Parameters("X_").Value = M_X 'Odsazeni na ose řez u x
+        PartDoc.ComponentDefinition.Parameters("Y_").Value = M_Y 'Odsazeni na ose řez u y
+        PartDoc.ComponentDefinition.Parameters("L_").Value = ML 'Délka trubky
         PartDoc.ComponentDefinition.Parameters("UHEL_SPARY_SE_ZAKLADNOU").Value = MUhelSpary 'Uhel rozevreni spary
         PartDoc.ComponentDefinition.Parameters("SIRKA_SPARY").Value = MSpara  'Sirka spary
 
@@ -280,17 +280,15 @@ Partial Public Class Form1
         SetMaterial(PartDoc)
         PartDoc.Update()
         IsoView()
-        ' This local shadows the field of the same name. It is the save folder, not the template
-        ' folder, and the field stays unchanged.
-        Dim TemplatePath As String
+        Dim TargetPath As String
         ' The last four characters (the ".iam" extension) are dropped and a folder with the
         ' assembly's name is used. "C:\Work\Duct.iam" becomes "C:\Work\Duct\". A name shorter than
         ' four characters makes Left raise an error.
-        TemplatePath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
+        TargetPath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
 
 
         ' When saving fails, nothing is inserted and the dialog stays open.
-        If Not SavePartTo(PartDoc, TemplatePath, "", True) Then
+        If Not SavePartTo(PartDoc, TargetPath, "", True) Then
             Exit Sub
         End If
 
@@ -325,9 +323,9 @@ Partial Public Class Form1
             PartDoc.ComponentDefinition.Parameters("B_").Value = MA 'Delka
             PartDoc.ComponentDefinition.Parameters("H_").Value = MB 'Sirka
             PartDoc.ComponentDefinition.Parameters("D_").Value = MD2 'Prumer 1
-            PartDoc.ComponentDefinition.Parameters("X_").Value = M_X 'Odsazeni na ose ??ez u x
-            PartDoc.ComponentDefinition.Parameters("Y_").Value = M_Y 'Odsazeni na ose ??ez u y
-            PartDoc.ComponentDefinition.Parameters("L_").Value = ML 'D?lka trubky
+            PartDoc.ComponentDefinition.Parameters("X_").Value = M_X 'Odsazeni na ose řez u x
+            PartDoc.ComponentDefinition.Parameters("Y_").Value = M_Y 'Odsazeni na ose řez u y
+            PartDoc.ComponentDefinition.Parameters("L_").Value = ML 'Délka trubky
             PartDoc.ComponentDefinition.Parameters("UHEL_SPARY_SE_ZAKLADNOU").Value = MUhelSpary 'Uhel rozevreni spary
             PartDoc.ComponentDefinition.Parameters("SIRKA_SPARY").Value = MSpara  'Sirka spary
 
@@ -346,9 +344,9 @@ Partial Public Class Form1
             SetMaterial(PartDoc)
             PartDoc.Update()
             IsoView()
-            Dim TemplatePath As String
-            TemplatePath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
-            If Not SavePartTo(PartDoc, TemplatePath, "", True) Then
+            Dim TargetPath As String
+            TargetPath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
+            If Not SavePartTo(PartDoc, TargetPath, "", True) Then
                 Exit Sub
             End If
 
@@ -399,10 +397,10 @@ Partial Public Class Form1
             PartDoc.Update()
             IsoView()
 
-            Dim TemplatePath As String
-            TemplatePath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
+            Dim TargetPath As String
+            TargetPath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
 
-            If Not SavePartTo(PartDoc, TemplatePath, "", True) Then
+            If Not SavePartTo(PartDoc, TargetPath, "", True) Then
                 Exit Sub
             End If
 
@@ -452,10 +450,10 @@ Partial Public Class Form1
             PartDoc.Update()
             IsoView()
 
-            Dim TemplatePath As String
-            TemplatePath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
+            Dim TargetPath As String
+            TargetPath = Strings.Left(InventorAsm.FullDocumentName, Len(InventorAsm.FullDocumentName) - 4) + "\"
 
-            If Not SavePartTo(PartDoc, TemplatePath, "", True) Then
+            If Not SavePartTo(PartDoc, TargetPath, "", True) Then
                 Exit Sub
             End If
 

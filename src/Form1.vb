@@ -197,8 +197,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Dim Form4 As New AboutBox1
-        Form4.Show()
+        Dim AboutBox1 As New AboutBox1
+        AboutBox1.Show()
     End Sub
 
     Private Sub TextBox84_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox84.TextChanged
