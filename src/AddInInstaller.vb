@@ -60,10 +60,10 @@ Public Class AddInInstaller
     Private Sub RegAsm(ByVal parameters As String)
         Dim asmLocation As String = System.Reflection.Assembly.GetExecutingAssembly.Location
        
-        Dim regasmProcess As Object = New Process
-        Dim soubor As New ProcessStartInfo
+        Dim regasmProcess As New Process
+        Dim startInfo As New ProcessStartInfo
 
-        With soubor
+        With startInfo
             .CreateNoWindow = True
             .ErrorDialog = False
             .UseShellExecute = False
@@ -73,8 +73,8 @@ Public Class AddInInstaller
         End With
 
         ' When regasm is not found, nothing runs and the install goes on after the message.
-        If soubor.FileName <> "" Then
-            regasmProcess.StartInfo = soubor
+        If startInfo.FileName <> "" Then
+            regasmProcess.StartInfo = startInfo
 
             regasmProcess.Start()
             ' Waits so registration is finished before the installer continues.
